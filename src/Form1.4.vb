@@ -362,12 +362,12 @@ Partial Public Class Form1
         If val311 <> "" Then
             If IsNumeric(val311) = True Then
                 ' One digit is always accepted. Longer entries must not start with 0 and must be
-                ' at most 11, so "5" passes while "05" and "12" fail. A non-numeric entry leaves
+                ' 0 to 11, so "5" passes while "05", "12" and "-5" fail. A non-numeric entry leaves
                 ' xv3 at 0.
                 If Len(val311) = 1 Then
                     xv3 = 1
                 ElseIf Strings.Left(val311, 1) <> "0" Then
-                    If CInt(val311) <= 11 Then
+                    If CInt(val311) >= 0 And CInt(val311) <= 11 Then
                         xv3 = 1
                     Else
                         xv3 = 0
@@ -389,7 +389,7 @@ Partial Public Class Form1
                 If Len(val411) = 1 Then
                     xv4 = 1
                 ElseIf Strings.Left(val411, 1) <> "0" Then
-                    If CInt(val411) <= 59 Then
+                    If CInt(val411) >= 0 And CInt(val411) <= 59 Then
                         xv4 = 1
                     Else
                         xv4 = 0
@@ -410,7 +410,7 @@ Partial Public Class Form1
                 If Len(val511) = 1 Then
                     xv5 = 1
                 ElseIf Strings.Left(val511, 1) <> "0" Then
-                    If CInt(val511) <= 59 Then
+                    If CInt(val511) >= 0 And CInt(val511) <= 59 Then
                         xv5 = 1
                     Else
                         xv5 = 0

@@ -27,8 +27,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Each part passes only if it is one digit, or has no leading zero and is at most 11 for hours
-    ''' or 59 for the others. So "05" and "12" fail. An empty or non-numeric part leaves its flag at
+    ''' Each part passes only if it is one digit, or has no leading zero and is 0 to 11 for hours
+    ''' or 0 to 59 for the others. So "05", "12" and "-5" fail. An empty or non-numeric part leaves its flag at
     ''' 0, and the whole time fails.
     ''' </summary>
     Public Function ValidTime(ByVal h As String, ByVal m As String, ByVal s As String) As Boolean
@@ -42,7 +42,7 @@ Partial Public Class Form1
                     If Len(h) = 1 Then
                         hh = 1
                     ElseIf Microsoft.VisualBasic.Left(h, 1) <> "0" Then
-                        If CInt(h) <= 11 Then
+                        If CInt(h) >= 0 And CInt(h) <= 11 Then
                             hh = 1
                         Else
                             hh = 0
@@ -63,7 +63,7 @@ Partial Public Class Form1
                     If Len(m) = 1 Then
                         mm = 1
                     ElseIf Microsoft.VisualBasic.Left(m, 1) <> "0" Then
-                        If CInt(m) <= 59 Then
+                        If CInt(m) >= 0 And CInt(m) <= 59 Then
                             mm = 1
                         Else
                             mm = 0
@@ -84,7 +84,7 @@ Partial Public Class Form1
                     If Len(s) = 1 Then
                         ss = 1
                     ElseIf Microsoft.VisualBasic.Left(s, 1) <> "0" Then
-                        If CInt(s) <= 59 Then
+                        If CInt(s) >= 0 And CInt(s) <= 59 Then
                             ss = 1
                         Else
                             ss = 0

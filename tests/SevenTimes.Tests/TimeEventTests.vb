@@ -191,6 +191,7 @@ Public Class TimeEventTests
         Assert.False(form.ValidTime("1", "1", "60"))
         Assert.False(form.ValidTime("", "1", "1"))
         Assert.False(form.ValidTime("a", "1", "1"))
+        Assert.False(form.ValidTime("-5", "1", "1"))
     End Sub
 
     <Fact>
@@ -217,6 +218,11 @@ Public Class TimeEventTests
         Assert.False(form.SaveButton1.Enabled)
 
         form.TimeBox4.Text = "x"
+        Tick(form.ValidTime1)
+        Assert.False(form.SaveButton1.Enabled)
+
+        ' A negative part, pasted past NumbersOnly, would make Save build an invalid DateTime.
+        form.TimeBox4.Text = "2" : form.TimeBox3.Text = "-5"
         Tick(form.ValidTime1)
         Assert.False(form.SaveButton1.Enabled)
         Click(form.CancelButton1)
