@@ -138,6 +138,10 @@ Partial Public Class Form1
             If MessageBox.Show("Are you sure you want to delete this time event (" & td & ")?", "Confirm Closing", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                 TickT1.Enabled = True
                 ScrollT1.Enabled = True
+                If eSwithcer = True Then
+                    SwitchT1.Enabled = True
+                    eSwithcer = False
+                End If
                 Return
             Else
                 xReturn = True

@@ -120,8 +120,26 @@ Public Class TimeEventTests
 
     <Fact>
     Public Sub DeleteRemovesTheSelectedRowFromListAndFile()
-        B02_Read.set005 = "1"
+        ' Answering No keeps the row and resumes the auto-switcher paused for the question.
         form.xAdd()
+        form.AutoSwitcherOnToolStripMenuItem.PerformClick()
+        form.ListView1.Items(0).Selected = True
+        Dim answer As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler answer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms
+                                        If box.Modal Then
+                                            answer.Stop()
+                                            box.DialogResult = DialogResult.No
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        form.DelteTimeToolStripMenuItem.PerformClick()
+        Assert.Equal(1, form.ListView1.Items.Count)
+        Assert.True(form.SwitchT1.Enabled)
+        form.AutoSwitcherOffToolStripMenuItem.PerformClick()
+
+        B02_Read.set005 = "1"
         form.xAdd()
         form.ListView1.Items(0).SubItems(1).Text = "First"
         form.tSave()
