@@ -59,7 +59,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TimerO_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerO.Tick
-        Opacity = Opacity + 25
+        Opacity = Opacity + 0.25
         If Opacity >= 1 Then
             TimerO.Enabled = False
         End If
