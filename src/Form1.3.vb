@@ -150,11 +150,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AboutMyAppToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutMyAppToolStripMenuItem.Click
-        ' ShowDialog returns only after the box closes, so the position set below applies the next
-        ' time it is shown.
-        Startup1.ShowDialog()
+        ' ShowDialog returns only after the box closes, so the position is set before it.
         Startup1.Top = Me.Top + 100
         Startup1.Left = Me.Left + (Me.Width - Startup1.Width) / 2
+        Startup1.ShowDialog()
     End Sub
 
     Private Sub CutToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CutToolStripMenuItem.Click
