@@ -491,6 +491,7 @@ Partial Public Class Form1
             Source.Height + xHeight)
             Dim bmpSrc As New Bitmap(Source.Width, _
                 Source.Height)
+            bmpSrc.Dispose()
             bmpSrc = New Bitmap(Source)
             ' The flip happens on the copy, so Source itself is never altered.
             bmpSrc.RotateFlip(RotateFlipType.RotateNoneFlipY)
@@ -521,6 +522,9 @@ Partial Public Class Form1
                 GraphicsUnit.Pixel, _
                 imgAttr)
             End With
+            imgAttr.Dispose()
+            graph.Dispose()
+            bmpSrc.Dispose()
 
             Return bmpDest
         End If
@@ -573,6 +577,7 @@ Partial Public Class Form1
             ' The last assignment wins, so drawing uses nearest neighbour.
             g.InterpolationMode = InterpolationMode.NearestNeighbor
             g.DrawImage(Source, imgSize)
+            g.Dispose()
 
             Return bmpTarget
 
