@@ -13,15 +13,15 @@ Partial Public Class Form1
         
         For Each tNode As Xml.XmlNode In tNodes
             'TimeList/tNode/tName
-            Dim d1 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("tName").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
-            Dim d2 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("tMsg").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
-            Dim d3 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("TimeSecs").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
-            Dim d4 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("tSecID").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
-            Dim d5 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("X1").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
-            Dim d6 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("X2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
-            Dim d7 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("X3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
-            Dim d8 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("X4").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
-            Dim d9 As String = Replace(Replace(Replace(Replace(Replace(tNode.SelectSingleNode("X5").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", Chr(39))
+            Dim d1 As String = tNode.SelectSingleNode("tName").InnerText
+            Dim d2 As String = tNode.SelectSingleNode("tMsg").InnerText
+            Dim d3 As String = tNode.SelectSingleNode("TimeSecs").InnerText
+            Dim d4 As String = tNode.SelectSingleNode("tSecID").InnerText
+            Dim d5 As String = tNode.SelectSingleNode("X1").InnerText
+            Dim d6 As String = tNode.SelectSingleNode("X2").InnerText
+            Dim d7 As String = tNode.SelectSingleNode("X3").InnerText
+            Dim d8 As String = tNode.SelectSingleNode("X4").InnerText
+            Dim d9 As String = tNode.SelectSingleNode("X5").InnerText
 
             ' Column 0 is the icon column. Subitems 1–9 hold tName, tMsg, TimeSecs, tSecID and
             ' X1–X5 in the order tSave writes them, so both methods must change together.
