@@ -632,10 +632,10 @@ Public Class Preferences1
     End Sub
 
     ''' <summary>
-    ''' Scroll is raised by user movement only, not by setting Value in code, so only drags reach
-    ''' this label update.
+    ''' ValueChanged is raised by user movement and by setting Value in Load, so the label shows the
+    ''' stored interval too.
     ''' </summary>
-    Private Sub TrackBarC1_Scroll(sender As System.Object, e As EventArgs) Handles TrackBarC1.Scroll
+    Private Sub TrackBarC1_Scroll(sender As System.Object, e As EventArgs) Handles TrackBarC1.ValueChanged
         If CheckBoxC1.Checked Then
             Dim interval As Integer
             interval = TrackBarC1.Value
