@@ -15,7 +15,8 @@ Public Class StartTests
         Using child As Process = Process.Start(info)
             Dim errors As String = child.StandardError.ReadToEnd()
             Assert.True(child.WaitForExit(120000), "the program did not end by itself")
-            Assert.Equal("", errors)
+            ' Mono's X11 driver now and then prints this line by itself; it is no fault of the program.
+            Assert.Equal("", errors.Replace("Could not set X locale modifiers" & vbLf, ""))
             Assert.Equal(0, child.ExitCode)
         End Using
         Assert.False(Directory.Exists(Path.Combine(home, ".config", "BelteZo")))
