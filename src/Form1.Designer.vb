@@ -132,7 +132,7 @@ Partial Class Form1
         Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AddTimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DelteTimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteTimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.AutoSwitcherOnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -1441,7 +1441,7 @@ Partial Class Form1
         '
         'TimeToolStripMenuItem
         '
-        Me.TimeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddTimeToolStripMenuItem, Me.DelteTimeToolStripMenuItem, Me.ToolStripSeparator2, Me.ToolStripMenuItem1})
+        Me.TimeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddTimeToolStripMenuItem, Me.DeleteTimeToolStripMenuItem, Me.ToolStripSeparator2, Me.ToolStripMenuItem1})
         Me.TimeToolStripMenuItem.Name = "TimeToolStripMenuItem"
         Me.TimeToolStripMenuItem.Size = New System.Drawing.Size(73, 20)
         Me.TimeToolStripMenuItem.Text = "&Time Event"
@@ -1454,14 +1454,14 @@ Partial Class Form1
         Me.AddTimeToolStripMenuItem.Size = New System.Drawing.Size(225, 22)
         Me.AddTimeToolStripMenuItem.Text = "&Add Time Event"
         '
-        'DelteTimeToolStripMenuItem
+        'DeleteTimeToolStripMenuItem
         '
-        Me.DelteTimeToolStripMenuItem.Enabled = False
-        Me.DelteTimeToolStripMenuItem.Name = "DelteTimeToolStripMenuItem"
-        Me.DelteTimeToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+        Me.DeleteTimeToolStripMenuItem.Enabled = False
+        Me.DeleteTimeToolStripMenuItem.Name = "DeleteTimeToolStripMenuItem"
+        Me.DeleteTimeToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
             Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
-        Me.DelteTimeToolStripMenuItem.Size = New System.Drawing.Size(225, 22)
-        Me.DelteTimeToolStripMenuItem.Text = "&Delete Time Event"
+        Me.DeleteTimeToolStripMenuItem.Size = New System.Drawing.Size(225, 22)
+        Me.DeleteTimeToolStripMenuItem.Text = "&Delete Time Event"
         '
         'ToolStripSeparator2
         '

@@ -113,16 +113,16 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub DelteTimeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DelteTimeToolStripMenuItem.Click
+    Private Sub DeleteTimeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteTimeToolStripMenuItem.Click
         TickT1.Enabled = False
         ScrollT1.Enabled = False
 
         TextBox1.Focus()
 
-        ' When set011 is "1", SwitchT1 is paused during the operation, and eSwithcer marks that it
+        ' When set011 is "1", SwitchT1 is paused during the operation, and eSwitcher marks that it
         ' must be restarted afterwards.
         If B02_Read.set011 = "1" Then
-            eSwithcer = True
+            eSwitcher = True
             SwitchT1.Enabled = False
         End If
 
@@ -138,9 +138,9 @@ Partial Public Class Form1
             If MessageBox.Show("Are you sure you want to delete this time event (" & td & ")?", "Confirm Closing", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                 TickT1.Enabled = True
                 ScrollT1.Enabled = True
-                If eSwithcer = True Then
+                If eSwitcher = True Then
                     SwitchT1.Enabled = True
-                    eSwithcer = False
+                    eSwitcher = False
                 End If
                 Return
             Else
@@ -161,9 +161,9 @@ Partial Public Class Form1
 
         IndexBox1.Text = 0
 
-        If eSwithcer = True Then
+        If eSwitcher = True Then
             SwitchT1.Enabled = True
-            eSwithcer = False
+            eSwitcher = False
         End If
 
 
@@ -244,7 +244,7 @@ Partial Public Class Form1
     Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
         If ListView1.SelectedItems.Count >= 1 Then
             EditButton1.Enabled = True
-            DelteTimeToolStripMenuItem.Enabled = True
+            DeleteTimeToolStripMenuItem.Enabled = True
             tRead()
             Label10.Left = 700
 
@@ -260,7 +260,7 @@ Partial Public Class Form1
             Label11.Text = tmtn
         Else
             EditButton1.Enabled = False
-            DelteTimeToolStripMenuItem.Enabled = False
+            DeleteTimeToolStripMenuItem.Enabled = False
             Label10.Text = ""
             Label11.Text = ""
             xDeselect()
@@ -327,7 +327,7 @@ Partial Public Class Form1
         ListView1.Enabled = False
         AddButton1.Enabled = False
         AddTimeToolStripMenuItem.Enabled = False
-        DelteTimeToolStripMenuItem.Enabled = False
+        DeleteTimeToolStripMenuItem.Enabled = False
 
         EditButton1.Enabled = False
 
@@ -350,7 +350,7 @@ Partial Public Class Form1
         ScrollT1.Enabled = False
 
         If B02_Read.set011 = "1" Then
-            eSwithcer = True
+            eSwitcher = True
             SwitchT1.Enabled = False
         End If
 
@@ -561,9 +561,9 @@ Partial Public Class Form1
 
             End With
 
-            If eSwithcer = True Then
+            If eSwitcher = True Then
                 SwitchT1.Enabled = True
-                eSwithcer = False
+                eSwitcher = False
             End If
         End If
 
@@ -592,9 +592,9 @@ Partial Public Class Form1
 
         ScrollT1.Enabled = True
 
-        If eSwithcer = True Then
+        If eSwitcher = True Then
             SwitchT1.Enabled = True
-            eSwithcer = False
+            eSwitcher = False
         End If
 
     End Sub

@@ -68,7 +68,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' End stops the process at once. FormClosing handlers do not run.
     ''' </summary>
-    Private Sub QuitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitToolStripMenuItem.Click
         End
     End Sub
 

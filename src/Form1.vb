@@ -146,7 +146,7 @@ Partial Public Class Form1
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents TimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddTimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DelteTimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteTimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents ScrollT1 As System.Windows.Forms.Timer
     Friend WithEvents Label11 As System.Windows.Forms.Label
@@ -182,12 +182,12 @@ Partial Public Class Form1
     Public settingsxml0 As String
     Public settingsxml1 As String
     ''' <summary>
-    ''' hr01, mn01 and se01 start at 0, and eSwithcer starts at False, until code assigns them.
+    ''' hr01, mn01 and se01 start at 0, and eSwitcher starts at False, until code assigns them.
     ''' </summary>
     Private hr01 As Integer
     Private mn01 As Integer
     Private se01 As Integer
-    Private eSwithcer As Boolean
+    Private eSwitcher As Boolean
 
     ''' <summary>
     ''' InitializeComponent creates every control and timer declared above. Until it returns, those

@@ -608,7 +608,7 @@ Public Class Preferences1
 
     End Sub
 
-    Private Sub DeskopButton2_Click(sender As System.Object, e As EventArgs) Handles DeskopButton2.Click
+    Private Sub DesktopButton2_Click(sender As System.Object, e As EventArgs) Handles DesktopButton2.Click
         '
         PathBoxB1.Text = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         '
@@ -635,7 +635,7 @@ Public Class Preferences1
     ''' ValueChanged is raised by user movement and by setting Value in Load, so the label shows the
     ''' stored interval too.
     ''' </summary>
-    Private Sub TrackBarC1_Scroll(sender As System.Object, e As EventArgs) Handles TrackBarC1.ValueChanged
+    Private Sub TrackBarC1_ValueChanged(sender As System.Object, e As EventArgs) Handles TrackBarC1.ValueChanged
         If CheckBoxC1.Checked Then
             Dim interval As Integer
             interval = TrackBarC1.Value

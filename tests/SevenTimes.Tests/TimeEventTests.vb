@@ -134,7 +134,7 @@ Public Class TimeEventTests
                                         End If
                                     Next
                                 End Sub
-        form.DelteTimeToolStripMenuItem.PerformClick()
+        form.DeleteTimeToolStripMenuItem.PerformClick()
         Assert.Equal(1, form.ListView1.Items.Count)
         Assert.True(form.SwitchT1.Enabled)
         form.AutoSwitcherOffToolStripMenuItem.PerformClick()
@@ -145,7 +145,7 @@ Public Class TimeEventTests
         form.tSave()
         form.tLoad()
         form.ListView1.Items(0).Selected = True
-        form.DelteTimeToolStripMenuItem.PerformClick()
+        form.DeleteTimeToolStripMenuItem.PerformClick()
 
         Assert.Equal(1, form.ListView1.Items.Count)
         Assert.Equal(1, Count(form.settingsxml1, "TimeList/TList"))
