@@ -168,7 +168,6 @@ Partial Public Class Form1
             If ListView1.Items.Count >= 1 Then
                 Dim ItemIndex As Integer = 0
                 Dim LastIndex As Integer = ListView1.Items.Count - 1
-                Dim Architect As Integer = 0
                 ' The index is kept as text and wraps after the last item. With 3 items, "2"
                 ' becomes "0" and "0" becomes "1". Non-numeric text throws and is swallowed, so
                 ' nothing changes.

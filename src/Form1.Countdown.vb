@@ -14,12 +14,12 @@ Partial Public Class Form1
             ' Reads the fourth column (subitem index 3) of the first selected row. With nothing
             ' selected, SelectedItems(0) throws and the Catch block shows zeros, so an empty
             ' selection needs no separate check.
-            Dim TimerIndex As String = ListView1.Items.Item(ListView1.SelectedItems(0).Index).SubItems(3).Text
+            Dim TimeSecs As String = ListView1.Items.Item(ListView1.SelectedItems(0).Index).SubItems(3).Text
 
             ' CUInt converts through a 32-bit unsigned value before widening to UInt64. Text that
             ' is empty, not numeric, negative or above 4294967295 throws and ends in the Catch
             ' block. Fractional text is rounded to a whole number.
-            Dim StartNum As UInt64 = CUInt(TimerIndex)
+            Dim TargetSecs As UInt64 = CUInt(TimeSecs)
             ' The target value counts seconds from midnight on 1 January 1980. Both this date and
             ' Now are local times, so the stored entry must be in local seconds from that same
             ' midnight, or the countdown shifts by the UTC offset.
@@ -37,18 +37,18 @@ Partial Public Class Form1
 
             ' Strictly greater, so a target equal to the current second falls to the zeros branch.
             ' The guard also keeps the unsigned subtraction below from going under zero.
-            If StartNum > tNow Then
+            If TargetSecs > tNow Then
 
-                Dim restOfTime As ULong = StartNum - tNow
+                Dim restOfTime As ULong = TargetSecs - tNow
 
                 ' TimeTick returns days, hours, minutes and seconds at indexes 0 to 3, as read
                 ' below. Example: restOfTime 90061 gives 1 day, 1 hour, 1 minute and 1 second.
-                Dim TimeIndex() As Integer = TimeTick(restOfTime)
+                Dim TimeParts() As Integer = TimeTick(restOfTime)
 
-                Dim D As Integer = TimeIndex(0)
-                Dim H As Integer = TimeIndex(1)
-                Dim M As Integer = TimeIndex(2)
-                Dim S As Integer = TimeIndex(3)
+                Dim D As Integer = TimeParts(0)
+                Dim H As Integer = TimeParts(1)
+                Dim M As Integer = TimeParts(2)
+                Dim S As Integer = TimeParts(3)
 
                 ' Each two-digit unit has three cases: zero shows "00", 1 to 9 gets a leading zero
                 ' in the first box, and 10 and above splits the number's text into characters.

@@ -36,7 +36,6 @@ Partial Public Class Form1
             vItem.SubItems.Add(d7)
             vItem.SubItems.Add(d8)
             vItem.SubItems.Add(d9)
-            vItem = Nothing
         Next
     End Sub
 
@@ -50,9 +49,8 @@ Partial Public Class Form1
             .Formatting = Xml.Formatting.Indented
             .WriteStartDocument()
                 .WriteStartElement("TimeList")
-                    Dim tItem As New ListViewItem
                     ' Every item needs at least ten columns, or SubItems.Item(9) throws.
-                    For Each tItem In ListView1.Items
+                    For Each tItem As ListViewItem In ListView1.Items
                         .WriteStartElement("TList")
                             .WriteElementString("tName", tItem.SubItems.Item(1).Text)
                             .WriteElementString("tMsg", tItem.SubItems.Item(2).Text)
@@ -87,15 +85,9 @@ Partial Public Class Form1
             xUnique2 = vTimeNow2.Year & vTimeNow2.Month & vTimeNow2.Day & vTimeNow2.Hour & vTimeNow2.Minute & vTimeNow2.Second & Strings.Right(CStr(vTick), 3)
         End If
 
-        Dim x1 As String = "0"
-        Dim x2 As String = "0"
-        Dim x3 As String = "0"
-        Dim x4 As String = "0"
-        Dim x5 As String = "0"
-
         ' tRead treats "0" in the name or message as empty and "0" in X1 as no time set. Subitem 4
         ' gets the id, and edits never change it.
-        ListView1.Items.Add(New ListViewItem(New String() {"", "Untitled", "0", "0", xUnique2, x1, x2, x3, x4, x5}))
+        ListView1.Items.Add(New ListViewItem(New String() {"", "Untitled", "0", "0", xUnique2, "0", "0", "0", "0", "0"}))
 
         ' Saving and then reloading sends the new row through tLoad, which gives it the icon and
         ' text of a stored row.
@@ -252,12 +244,8 @@ Partial Public Class Form1
             ScrollT1.Enabled = True
 
             Dim drow As Integer = ListView1.SelectedItems(0).Index
-            Dim tmt As String
-            tmt = ListView1.Items(drow).SubItems.Item(2).Text
-            Dim tmtn As String
-            tmtn = ListView1.Items(drow).SubItems.Item(1).Text
-            Label10.Text = tmt
-            Label11.Text = tmtn
+            Label10.Text = ListView1.Items(drow).SubItems.Item(2).Text
+            Label11.Text = ListView1.Items(drow).SubItems.Item(1).Text
         Else
             EditButton1.Enabled = False
             DeleteTimeToolStripMenuItem.Enabled = False
@@ -293,8 +281,7 @@ Partial Public Class Form1
         TimeBox3.Text = ""
         TimeBox4.Text = ""
         TimeBox5.Text = ""
-        Dim t1 As Date = Now()
-        DateTimePicker1.Value = t1
+        DateTimePicker1.Value = Now
 
         TickT1.Enabled = False
         ScrollT1.Enabled = False
@@ -480,17 +467,14 @@ Partial Public Class Form1
         ' Output is "year,month,day,hour,minute,second" with a 24-hour hour, and tRead splits it
         ' by these same field positions. For 2012, 3, 5, hour 2 with PM, 7, 9 it gives
         ' "2012,3,5,14,7,9".
-        Dim returnValue As String = y0 & "," & m0 & "," & d0 & "," & CStr(H2) & "," & n0 & "," & s0
-        Return returnValue
+        Return y0 & "," & m0 & "," & d0 & "," & CStr(H2) & "," & n0 & "," & s0
     End Function
 
     Private Sub SaveButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton1.Click
         Dim xReturn As Boolean = False
-        Dim NOW1 As DateTime = Now  'This moment
 
         Dim ts1 As TimeSpan
 
-        Dim date1 As DateTime = DateTimePicker1.Value
         Dim timeh As Integer
         If RadioButton1b.Checked Then
             timeh = CType(TimeBox3.Text, Integer) + 12
@@ -501,7 +485,7 @@ Partial Public Class Form1
         Dim times As Integer = CType(TimeBox5.Text, Integer)
 
         Dim date2 As DateTime = New DateTime(DateTimePicker1.Value.Year, DateTimePicker1.Value.Month, DateTimePicker1.Value.Day, timeh, timem, times)
-        ts1 = date2.Subtract(NOW1)
+        ts1 = date2.Subtract(Now)
         ' When set006 is "1", past times are saved without asking. Otherwise a time at or before
         ' now needs confirmation.
         If B02_Read.set006 <> "1" Then

@@ -1,8 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Functns"
-    'funktions.
+#Region "Functions"
     Private Function TimeTick(ByVal t0 As ULong) As Integer()
         Dim d, h, m, s As Integer
         If t0 < 60 Then
@@ -29,9 +28,7 @@ Partial Public Class Form1
             s = t0 - d * 86400 - h * 3600 - m * 60
         End If
         ' Returned order is days, hours, minutes, seconds.
-        Dim dd() As Integer = {d, h, m, s}
-        Return dd
+        Return {d, h, m, s}
     End Function
 #End Region
-'end of class.
 End Class

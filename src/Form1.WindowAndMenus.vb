@@ -489,14 +489,10 @@ Partial Public Class Form1
             Dim colMat As System.Drawing.Imaging.ColorMatrix
             bmpDest = New Bitmap(imgRect.Width, _
             Source.Height + xHeight)
-            Dim bmpSrc As New Bitmap(Source.Width, _
-                Source.Height)
-            bmpSrc.Dispose()
-            bmpSrc = New Bitmap(Source)
+            Dim bmpSrc As New Bitmap(Source)
             ' The flip happens on the copy, so Source itself is never altered.
             bmpSrc.RotateFlip(RotateFlipType.RotateNoneFlipY)
             Dim r As New Rectangle(0, 0, Source.Width, Source.Height)
-            Dim r2 As New Rectangle(0, 0, Source.Width, Source.Height)
             graph = Graphics.FromImage(bmpDest)
             Dim graphRecAttr As New Rectangle(0, _
                 Source.Height, _
@@ -541,8 +537,8 @@ Partial Public Class Form1
             Throw New NullReferenceException("Error: Source not defined...")
         Else
             'RESCALES IMAGE TO FIT WIDTH (Preferred) OR HEIGHT
-            Dim ratioW As Double = CDbl(Source.Size.Width / SizeW)
-            Dim ratioH As Double = CDbl(Source.Size.Height / SizeH)
+            Dim ratioW As Double = Source.Size.Width / SizeW
+            Dim ratioH As Double = Source.Size.Height / SizeH
 
             Dim ratioMW As Double
             Dim ratioMH As Double
@@ -550,16 +546,16 @@ Partial Public Class Form1
 
             If ratioW > ratioH Then
                 'Too wide, resize the width!
-                ratioMW = CDbl(SizeW / Source.Size.Width)
-                ratioMH = CDbl(Source.Size.Height * ratioMW)
+                ratioMW = SizeW / Source.Size.Width
+                ratioMH = Source.Size.Height * ratioMW
 
                 imgSize.Width = SizeW
                 imgSize.Height = CInt(ratioMH)
 
             ElseIf ratioW < ratioH Then
                 'Too tall, resize the height
-                ratioMH = CDbl(SizeH / Source.Size.Height)
-                ratioMW = CDbl(Source.Size.Width * ratioMH)
+                ratioMH = SizeH / Source.Size.Height
+                ratioMW = Source.Size.Width * ratioMH
 
                 imgSize.Width = CInt(ratioMW)
                 imgSize.Height = SizeH
@@ -573,8 +569,6 @@ Partial Public Class Form1
             Dim bmpTarget As New Bitmap(imgSize.Width, _
                imgSize.Height)
             Dim g As Graphics = Graphics.FromImage(bmpTarget)
-            g.InterpolationMode = InterpolationMode.HighQualityBicubic
-            ' The last assignment wins, so drawing uses nearest neighbour.
             g.InterpolationMode = InterpolationMode.NearestNeighbor
             g.DrawImage(Source, imgSize)
             g.Dispose()

@@ -301,12 +301,8 @@ Public Class Preferences1
 
     Private Sub ShowButton1_Click(sender As System.Object, e As EventArgs) Handles ShowButton1.Click
 
-        Dim PathFile1 As String
-        '
-        PathFile1 = SystemPath1.Text
-        '
         Try
-            System.Diagnostics.Process.Start("explorer.exe", System.IO.Path.GetDirectoryName(PathFile1))
+            System.Diagnostics.Process.Start("explorer.exe", System.IO.Path.GetDirectoryName(SystemPath1.Text))
         Catch g As FileNotFoundException
             MsgBox("The system file cannot be found.")
         Catch ex As Exception
@@ -622,9 +618,7 @@ Public Class Preferences1
     Private Sub CheckBoxC1_CheckedChanged(sender As System.Object, e As EventArgs) Handles CheckBoxC1.CheckedChanged
         If CheckBoxC1.Checked Then
             TrackBarC1.Enabled = True
-            Dim interval As Integer
-            interval = TrackBarC1.Value
-            LabelC1.Text = "Switching time events every " & interval & " seconds"
+            LabelC1.Text = "Switching time events every " & TrackBarC1.Value & " seconds"
         Else
             TrackBarC1.Enabled = False
             LabelC1.Text = "Auto-switcher is currently disabled"
@@ -637,9 +631,7 @@ Public Class Preferences1
     ''' </summary>
     Private Sub TrackBarC1_ValueChanged(sender As System.Object, e As EventArgs) Handles TrackBarC1.ValueChanged
         If CheckBoxC1.Checked Then
-            Dim interval As Integer
-            interval = TrackBarC1.Value
-            LabelC1.Text = "Switching time events every " & interval & " seconds"
+            LabelC1.Text = "Switching time events every " & TrackBarC1.Value & " seconds"
         End If
     End Sub
     ''' <summary>
